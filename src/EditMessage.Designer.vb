@@ -56,10 +56,8 @@ Partial Class EditMessage
         '
         'EditMessage
         '
-        Me.AcceptButton = Me.btnOK
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.CancelButton = Me.btnCancel
         Me.ClientSize = New System.Drawing.Size(624, 187)
         Me.Controls.Add(Me.btnCancel)
         Me.Controls.Add(Me.btnOK)

@@ -220,15 +220,16 @@ Public Class JobTests
         OnUi(Sub()
                  Dim main = Start()
                  Dim shown As New List(Of String)
-                 Dim before As String() = Directory.GetFiles(IO.Path.GetTempPath())
+                 Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid().ToString() & ".txt")
                  main.lblMessage.Text = "KEEP"
+                 main.SaveFileDialog1.FileName = path
                  Answer(Press("Cancel"), ReadAndOk(shown))
                  main.SaveMessageToolStripMenuItem.PerformClick()
                  Answer(Press("Cancel"), ReadAndOk(shown))
                  main.OpenMessageToolStripMenuItem.PerformClick()
                  Assert.Equal({"Action cancelled.", "Action cancelled."}, shown.ToArray())
                  Assert.Equal("KEEP", main.lblMessage.Text)
-                 Assert.Equal(before, Directory.GetFiles(IO.Path.GetTempPath()))
+                 Assert.False(File.Exists(path))
              End Sub)
     End Sub
 
