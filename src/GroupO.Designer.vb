@@ -148,6 +148,7 @@ Partial Class GroupO
         Me.Controls.Add(Me.btnQ)
         Me.Controls.Add(Me.btnP)
         Me.Controls.Add(Me.btnO)
+        Me.MinimizeBox = False
         Me.Name = "GroupO"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Group O"

@@ -45,6 +45,8 @@ Public Class JobTests
                      Dim said = Spoken(Sub() Find(main, "btnGroup" & group).PerformClick())
                      Assert.Equal({"Group    " & group}, said)
                      Assert.True(GroupForm(group).Visible, group)
+                     ' Show does not bring back a minimized form, so its button could not reopen it.
+                     Assert.False(GroupForm(group).MinimizeBox, group)
                  Next
              End Sub)
     End Sub
