@@ -14,14 +14,14 @@ Public Class GroupI
         My.Computer.Clipboard.SetText(MainForm.lblMessage.Text)
 
         ' A new voice is created on every click, even when speech is off.
-        Dim BoksOlomnya As New SpVoice
+        Dim Speaker As New SpVoice
 
         ' Speech happens only when the main screen's lblSpk reads "Yes"; any other text, including
         ' empty, skips it.
         If MainForm.lblSpk.Text = "Yes" Then
             ' SVSFDefault speaks synchronously, so Hide below runs only after the letter has been
             ' spoken, and the picker stays on screen until then.
-            BoksOlomnya.Speak("I", SpeechVoiceSpeakFlags.SVSFDefault)
+            Speaker.Speak("I", SpeechVoiceSpeakFlags.SVSFDefault)
         End If
 
         ' Hiding rather than closing keeps this form instance for reuse, so its Load handler will
@@ -35,10 +35,10 @@ Public Class GroupI
 
         My.Computer.Clipboard.SetText(MainForm.lblMessage.Text)
 
-        Dim BoksOlomnya As New SpVoice
+        Dim Speaker As New SpVoice
 
         If MainForm.lblSpk.Text = "Yes" Then
-            BoksOlomnya.Speak("J", SpeechVoiceSpeakFlags.SVSFDefault)
+            Speaker.Speak("J", SpeechVoiceSpeakFlags.SVSFDefault)
         End If
 
         Me.Hide()
@@ -50,10 +50,10 @@ Public Class GroupI
 
         My.Computer.Clipboard.SetText(MainForm.lblMessage.Text)
 
-        Dim BoksOlomnya As New SpVoice
+        Dim Speaker As New SpVoice
 
         If MainForm.lblSpk.Text = "Yes" Then
-            BoksOlomnya.Speak("K", SpeechVoiceSpeakFlags.SVSFDefault)
+            Speaker.Speak("K", SpeechVoiceSpeakFlags.SVSFDefault)
         End If
 
         Me.Hide()
@@ -65,10 +65,10 @@ Public Class GroupI
 
         My.Computer.Clipboard.SetText(MainForm.lblMessage.Text)
 
-        Dim BoksOlomnya As New SpVoice
+        Dim Speaker As New SpVoice
 
         If MainForm.lblSpk.Text = "Yes" Then
-            BoksOlomnya.Speak("L", SpeechVoiceSpeakFlags.SVSFDefault)
+            Speaker.Speak("L", SpeechVoiceSpeakFlags.SVSFDefault)
         End If
 
         Me.Hide()
@@ -80,10 +80,10 @@ Public Class GroupI
 
         My.Computer.Clipboard.SetText(MainForm.lblMessage.Text)
 
-        Dim BoksOlomnya As New SpVoice
+        Dim Speaker As New SpVoice
 
         If MainForm.lblSpk.Text = "Yes" Then
-            BoksOlomnya.Speak("M", SpeechVoiceSpeakFlags.SVSFDefault)
+            Speaker.Speak("M", SpeechVoiceSpeakFlags.SVSFDefault)
         End If
 
         Me.Hide()
@@ -95,10 +95,10 @@ Public Class GroupI
 
         My.Computer.Clipboard.SetText(MainForm.lblMessage.Text)
 
-        Dim BoksOlomnya As New SpVoice
+        Dim Speaker As New SpVoice
 
         If MainForm.lblSpk.Text = "Yes" Then
-            BoksOlomnya.Speak("N", SpeechVoiceSpeakFlags.SVSFDefault)
+            Speaker.Speak("N", SpeechVoiceSpeakFlags.SVSFDefault)
         End If
 
         Me.Hide()
