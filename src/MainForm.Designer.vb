@@ -39,8 +39,8 @@ Partial Class MainForm
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EditToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CopyMessageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.PasteClipboardToMessageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.EditMessageToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.EditMessageToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
         Me.SpeechToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.SpeakOnButtonClickToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -187,7 +187,7 @@ Partial Class MainForm
         '
         'EditToolStripMenuItem
         '
-        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CopyMessageToolStripMenuItem, Me.EditMessageToolStripMenuItem, Me.EditMessageToolStripMenuItem1})
+        Me.EditToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.CopyMessageToolStripMenuItem, Me.PasteClipboardToMessageToolStripMenuItem, Me.EditMessageToolStripMenuItem})
         Me.EditToolStripMenuItem.Name = "EditToolStripMenuItem"
         Me.EditToolStripMenuItem.Size = New System.Drawing.Size(39, 20)
         Me.EditToolStripMenuItem.Text = "Edit"
@@ -198,17 +198,17 @@ Partial Class MainForm
         Me.CopyMessageToolStripMenuItem.Size = New System.Drawing.Size(220, 22)
         Me.CopyMessageToolStripMenuItem.Text = "Copy Message to Clipboard"
         '
+        'PasteClipboardToMessageToolStripMenuItem
+        '
+        Me.PasteClipboardToMessageToolStripMenuItem.Name = "PasteClipboardToMessageToolStripMenuItem"
+        Me.PasteClipboardToMessageToolStripMenuItem.Size = New System.Drawing.Size(220, 22)
+        Me.PasteClipboardToMessageToolStripMenuItem.Text = "Paste Clipboard to Message"
+        '
         'EditMessageToolStripMenuItem
         '
         Me.EditMessageToolStripMenuItem.Name = "EditMessageToolStripMenuItem"
         Me.EditMessageToolStripMenuItem.Size = New System.Drawing.Size(220, 22)
-        Me.EditMessageToolStripMenuItem.Text = "Paste Clipboard to Message"
-        '
-        'EditMessageToolStripMenuItem1
-        '
-        Me.EditMessageToolStripMenuItem1.Name = "EditMessageToolStripMenuItem1"
-        Me.EditMessageToolStripMenuItem1.Size = New System.Drawing.Size(220, 22)
-        Me.EditMessageToolStripMenuItem1.Text = "Edit Message"
+        Me.EditMessageToolStripMenuItem.Text = "Edit Message"
         '
         'SpeechToolStripMenuItem
         '
@@ -321,10 +321,10 @@ Partial Class MainForm
     Friend WithEvents lblSpk As System.Windows.Forms.Label
     Friend WithEvents timerSpk As System.Windows.Forms.Timer
     Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
-    Friend WithEvents EditMessageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PasteClipboardToMessageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents OpenMessageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewMessageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents EditMessageToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EditMessageToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

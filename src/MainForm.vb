@@ -256,7 +256,7 @@ Public Class MainForm
     End Sub
 
 
-    Private Sub EditMessageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditMessageToolStripMenuItem.Click
+    Private Sub PasteClipboardToMessageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteClipboardToMessageToolStripMenuItem.Click
 
         ' Replaces the whole message. Clipboard.GetText returns an empty string when the clipboard
         ' holds no text, so the message is then cleared.
@@ -270,7 +270,7 @@ Public Class MainForm
         End If
     End Sub
 
-    Private Sub EditMessageToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditMessageToolStripMenuItem1.Click
+    Private Sub EditMessageToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditMessageToolStripMenuItem.Click
 
         EditMessage.Show()
     End Sub

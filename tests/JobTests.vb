@@ -293,10 +293,10 @@ Public Class JobTests
                  Dim main = Start()
                  main.lblMessage.Text = "OLD"
                  Clipboard.SetText("PASTED")
-                 main.EditMessageToolStripMenuItem.PerformClick()
+                 main.PasteClipboardToMessageToolStripMenuItem.PerformClick()
                  Assert.Equal("PASTED", main.lblMessage.Text)
                  Clipboard.Clear()
-                 main.EditMessageToolStripMenuItem.PerformClick()
+                 main.PasteClipboardToMessageToolStripMenuItem.PerformClick()
                  Assert.Equal("", main.lblMessage.Text)
              End Sub)
     End Sub
@@ -306,13 +306,13 @@ Public Class JobTests
         OnUi(Sub()
                  Dim main = Start()
                  main.lblMessage.Text = "OLD"
-                 main.EditMessageToolStripMenuItem1.PerformClick()
+                 main.EditMessageToolStripMenuItem.PerformClick()
                  Assert.Equal("OLD", Forms.EditMessage.txtMessage.Text)
                  Forms.EditMessage.txtMessage.Text = "NEW"
                  Forms.EditMessage.btnCancel.PerformClick()
                  Assert.Equal("OLD", main.lblMessage.Text)
 
-                 main.EditMessageToolStripMenuItem1.PerformClick()
+                 main.EditMessageToolStripMenuItem.PerformClick()
                  Assert.Equal("OLD", Forms.EditMessage.txtMessage.Text)
                  Forms.EditMessage.txtMessage.Text = "NEW"
                  Dim edit As Form = Forms.EditMessage
