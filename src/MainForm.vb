@@ -246,11 +246,11 @@ Public Class MainForm
             Return
         End If
 
-        Dim inpFile As String = SaveFileDialog1.FileName
+        Dim outFile As String = SaveFileDialog1.FileName
         Dim sw As System.IO.StreamWriter
         ' StreamWriter(path) overwrites an existing file. The dialog's overwrite prompt is the
         ' only warning.
-        sw = New System.IO.StreamWriter(inpFile)
+        sw = New System.IO.StreamWriter(outFile)
         sw.Write(lblMessage.Text)
         sw.Close()
     End Sub
