@@ -154,7 +154,6 @@ Public Class MainForm
 
         btnDel.Enabled = False
         Dim longLength As Integer
-        Dim shortMessage As String
         Dim longMessage As String = lblMessage.Text
         longLength = longMessage.Length
         ' Clipboard.SetText rejects an empty string, so a one-character message clears the
@@ -162,8 +161,7 @@ Public Class MainForm
         ' ms.
         If longLength > 1 Then
             ' Get message without last character
-            shortMessage = longMessage.Substring(0, longLength - 1)
-            lblMessage.Text = shortMessage
+            lblMessage.Text = longMessage.Substring(0, longLength - 1)
 
             ' Place the contents of the message to the clipboard
             My.Computer.Clipboard.SetText(lblMessage.Text)
