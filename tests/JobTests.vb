@@ -59,13 +59,13 @@ Public Class JobTests
                  For i As Integer = 0 To Groups.Length - 1
                      Dim group As String = Groups(i)
                      For Each letter As Char In Letters(i)
-                         Find(main, "btnGroup" & Groups(i)).PerformClick()
+                         Find(main, "btnGroup" & group).PerformClick()
                          Dim said = Spoken(Sub() Find(GroupForm(group), "btn" & letter).PerformClick())
                          expected &= letter
                          Assert.Equal(expected, main.lblMessage.Text)
                          Assert.Equal(expected, Clipboard.GetText())
                          Assert.Equal({CStr(letter)}, said)
-                         Assert.False(GroupForm(Groups(i)).Visible, letter)
+                         Assert.False(GroupForm(group).Visible, letter)
                      Next
                  Next
              End Sub)
